@@ -1,6 +1,6 @@
 ''' <summary>
-''' Main menu. One button opens the exercise screen and another quits; the rest open topic screens
-''' and are hidden in the designer.
+''' Main menu. One button opens the exercise screen and another quits; the rest open topic screens.
+''' Button7, Button8 and Button9 are shown; Button1, Button5 and Button6 are hidden in the designer.
 ''' </summary>
 Public Class Form1
 
@@ -67,6 +67,21 @@ Public Class Form1
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Me.Visible = False
         Form10.Visible = True
+    End Sub
+
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Me.Visible = False
+        Form3.Visible = True
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        Me.Visible = False
+        Form6.Visible = True
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Me.Visible = False
+        Form7.Visible = True
     End Sub
     ''' <summary>
     ''' Clears every answer, result and counter on Form11 and resets the shared exercise fields.

@@ -4,7 +4,7 @@ Public Class Form2
         Dim r As New Random
         ' Next(17) returns 0 to 16, so number1 runs from 1 to 17; each image list holds 18 images.
         number1 = r.Next(17) + 1
-        PictureBox1.Image = ImageList4.Images(5)
+        PictureBox1.Image = ImageList4.Images(number1)
 
 
     End Sub

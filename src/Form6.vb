@@ -124,7 +124,7 @@ Public Class Form6
         ' and PictureBox6.
         If number2 = 0 And RadioButton1.Checked = True Then
             Label1.Text = "Rétt"
-        ElseIf number2 = 1 And RadioButton4.Checked = True Then
+        ElseIf number2 = 1 And RadioButton3.Checked = True Then
             Label1.Text = "Rétt"
         ElseIf number2 = 2 And RadioButton4.Checked = True Then
             Label1.Text = "Rétt"
@@ -133,6 +133,16 @@ Public Class Form6
         ElseIf number2 = 4 And RadioButton2.Checked = True Then
             Label1.Text = "Rétt"
         ElseIf number2 = 5 And RadioButton4.Checked = True Then
+            Label1.Text = "Rétt"
+        ElseIf number2 = 6 And RadioButton3.Checked = True Then
+            Label1.Text = "Rétt"
+        ElseIf number2 = 7 And RadioButton1.Checked = True Then
+            Label1.Text = "Rétt"
+        ElseIf number2 = 8 And RadioButton1.Checked = True Then
+            Label1.Text = "Rétt"
+        ElseIf number2 = 9 And RadioButton3.Checked = True Then
+            Label1.Text = "Rétt"
+        ElseIf number2 = 10 And RadioButton2.Checked = True Then
             Label1.Text = "Rétt"
         Else
             Label1.Text = "Rangt"
