@@ -113,7 +113,7 @@ Partial Class Form1
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(150, 91)
         Me.Button8.TabIndex = 10
-        Me.Button8.Text = "Algebrubrot: margföldun og deiling"
+        Me.Button8.Text = "Margföldun og deiling"
         Me.Button8.UseVisualStyleBackColor = False
         '
         'Button9
@@ -125,7 +125,7 @@ Partial Class Form1
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(150, 91)
         Me.Button9.TabIndex = 11
-        Me.Button9.Text = "Algebrubrot: samlagning og frádráttur"
+        Me.Button9.Text = "Samlagning og frádráttur"
         Me.Button9.UseVisualStyleBackColor = False
         '
         'Label1
