@@ -1,5 +1,3 @@
-Imports stytting
-
 ''' <summary>
 ''' Form11, the quadratic function exercise; its state is Form1's public fields.
 ''' </summary>
