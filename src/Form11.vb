@@ -23,7 +23,7 @@ Public Class Form11
             Form1.x2 = (-Form1.b - Math.Sqrt(Form1.d)) / (2 * Form1.a)
         End If
         Form1.tx = -Form1.b / (2 * Form1.a)
-        Form1.ty = Form1.a * Form1.tx ^ 2 + Form1.b * Form1.tx + Form1.c
+        Form1.ty = Fall(Form1.tx)
         Form1.fd = Form1.fd + 1
 
         Label7.Text = "f(x) = " & Form1.a & "x² " & Format(Form1.b, "+ 0;- 0") & "x " & Format(Form1.c, "+ 0;- 0")
@@ -126,8 +126,13 @@ Public Class Form11
             Case 5 : Return Form1.c
         End Select
         Dim x As Double = CDbl(Controls("Label" & (49 + i)).Text)
-        Form1.f = Form1.a * x ^ 2 + Form1.b * x + Form1.c
+        Form1.f = Fall(x)
         Return Form1.f
+    End Function
+
+    ''' <summary>f(x) = ax² + bx + c for the current exercise.</summary>
+    Private Function Fall(x As Double) As Double
+        Return Form1.a * x ^ 2 + Form1.b * x + Form1.c
     End Function
 
     ' Numbers are compared to two decimals, halves rounded away from zero as taught in school.
