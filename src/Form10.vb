@@ -102,7 +102,7 @@ Public Class Form10
         End If
     End Sub
 
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         PictureBox3.Visible = False
         Label1.Text = ""
     End Sub
@@ -147,10 +147,6 @@ Public Class Form10
 
     End Sub
 
-    Private Sub Form6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
-    End Sub
-
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ' The form is hidden, not closed, so it and its current exercise stay alive for the next
         ' time it is shown.
@@ -167,10 +163,6 @@ Public Class Form10
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
-
-    End Sub
-
-    Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 End Class

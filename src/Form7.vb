@@ -111,7 +111,7 @@ Public Class Form7
         End If
     End Sub
 
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         PictureBox3.Visible = False
         Label1.Text = ""
@@ -165,14 +165,6 @@ Public Class Form7
 
 
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
-
-    End Sub
-
-    Private Sub Form6_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
-    End Sub
-
-    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
