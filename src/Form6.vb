@@ -14,10 +14,10 @@ Public Class Form6
         RadioButton4.Checked = False
         ' The factorisation stays hidden each round until Button2 is clicked.
         PictureBox3.Visible = False
-        Dim objekt As New Random()
-        number1 = objekt.Next(10) + 1
+        Dim rnd As New Random()
+        number1 = rnd.Next(10) + 1
         number2 = number1
-        a = objekt.Next(2) + 1
+        a = rnd.Next(2) + 1
 
 
         ' This keeps number2 - a from going below 0. Example: number1 = 1 and a = 2 gives number2
